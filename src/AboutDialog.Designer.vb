@@ -38,6 +38,7 @@ Partial Class AboutDialog
         Me.Button1.Name = "Button1"
         Me.Button1.TabIndex = 0
         Me.Button1.Text = "OK"
+        Me.Button1.DialogResult = System.Windows.Forms.DialogResult.OK
         '
         'Label1
         '
