@@ -38,7 +38,7 @@ Public Class Form1
     ''' </summary>
     Function decDBM2MW(ByVal decValDBM) As Decimal
         Try
-            decDBM2MW = CDec(10 ^ (CDbl(decValDBM / 10)))
+            decDBM2MW = CDec(10 ^ CDbl(decValDBM / 10))
         Catch
             MsgBox("Bitte überprüfen Sie Ihre Eingabe!", MsgBoxStyle.SystemModal Or MsgBoxStyle.Information, "Message Box")
         End Try
@@ -51,7 +51,7 @@ Public Class Form1
     ''' </summary>
     Function decMW2DBM(ByVal decValMW) As Decimal
         Try
-            decMW2DBM = CDec((10 * Math.Log10(CDbl(decValMW))))
+            decMW2DBM = CDec(10 * Math.Log10(CDbl(decValMW)))
         Catch
             MsgBox("Bitte überprüfen Sie Ihre Eingabe!", MsgBoxStyle.SystemModal Or MsgBoxStyle.Information, "Message Box")
         End Try
